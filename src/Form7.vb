@@ -8,9 +8,7 @@ Public Class Form7
     Public AccelAdjust() As NumericUpDown
     Public AccelRPMadj() As NumericUpDown
     Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' ReDim takes the upper bound, so this makes 11 slots (0 to 10), and only 0 to 9 are
-        ' assigned below.
-        ReDim AccelInc(10)
+        ReDim AccelInc(9)
         AccelInc(0) = AceIncud1
         AccelInc(1) = AceIncud2
         AccelInc(2) = AceIncud3
@@ -23,6 +21,7 @@ Public Class Form7
         AccelInc(9) = AceIncud10
 
         For i = 0 To AccelInc.Length - 1
+            AddHandler AccelInc(i).ValueChanged, AddressOf AccelInc_ValueChanged
         Next
 
 
@@ -49,7 +48,7 @@ Public Class Form7
 
     ''' <summary>
     ''' Draws the 0 to 200 grid, one horizontal line every 50, with ten columns matching the 10% to
-    ''' 100% labels.
+    ''' 100% labels, and joins the ten AccelInc values with a line.
     ''' </summary>
     Private Sub PictureBox1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
         Dim g As Graphics = e.Graphics
@@ -59,7 +58,7 @@ Public Class Form7
         Dim right As Integer
         Dim j As Object
         Dim numLines As Integer
-        Dim i As Object
+        Dim i As Integer
         Dim x1 As Integer
         ' ラインの始点
         Dim y1 As Integer
@@ -89,18 +88,20 @@ Public Class Form7
         ' 横ラインを引く。
         For i = 0 To numLines
             If i > 0 Then
-                g.DrawLine(New Pen(Color.LightGray), i * right / numLines, top, i * right / numLines, 0)
-                g.DrawLine(New Pen(Color.Black), i * right / numLines, top, i * right / numLines, top - 5)
+                g.DrawLine(New Pen(Color.LightGray), CSng(i * right / numLines), top, CSng(i * right / numLines), 0)
+                g.DrawLine(New Pen(Color.Black), CSng(i * right / numLines), top, CSng(i * right / numLines), top - 5)
             End If
 
         Next i
         '各点を表示
-        For i = 0 To numLines
+        For i = 0 To numLines - 1
             ' Assigning to an Integer rounds half to even: with right = 405, 405 / 10 = 40.5
             ' becomes 40.
             x1 = i * right / numLines
-            If i < numLines Then
+            y1 = top - 1 - CInt(((Convert.ToSingle(AccelInc(i).Value) - 0) * top) / dataRange)
+            If i < numLines - 1 Then
                 x2 = ((i + 1) * right) / numLines
+                y2 = top - 1 - CInt(((Convert.ToSingle(AccelInc(i + 1).Value) - 0) * top) / dataRange)
                 ' ラインを描く
                 g.DrawLine(New Pen(Color.Blue, 3), x1, y1, x2, y2)
             End If
