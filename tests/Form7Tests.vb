@@ -5,16 +5,28 @@
 ''' buttons that close it.
 ''' </summary>
 Public Class Form7Tests
-    ''' <summary>The pixel where a graph's point i of numLines columns stands for value on 0 to range.</summary>
-    Private Shared Function PointAt(box As PictureBox, numLines As Integer, i As Integer, value As Single, range As Single) As Color
+    ''' <summary>
+    ''' Sets the inputs to values one by one, checking that the first change repaints box, then
+    ''' that point i stands where value i maps on 0 to range, in column i of numLines.
+    ''' </summary>
+    Private Shared Sub AssertGraphFollows(box As PictureBox, inputs() As NumericUpDown, values() As Decimal, numLines As Integer, range As Single)
+        Dim paints As Integer = 0
+        AddHandler box.Paint, Sub() paints += 1
+        inputs(0).Value = values(0)
+        Assert.True(paints > 0)
+        For i = 1 To inputs.Length - 1
+            inputs(i).Value = values(i)
+        Next
         Dim top As Integer = box.Height - 2
-        Dim x As Integer = i * (box.Width - 3) / numLines
-        Dim y As Integer = top - 1 - CInt(value * top / range)
         Using bmp As New Bitmap(box.Width, box.Height)
             box.DrawToBitmap(bmp, New Rectangle(0, 0, box.Width, box.Height))
-            Return bmp.GetPixel(x, y)
+            For i = 0 To inputs.Length - 1
+                Dim x As Integer = i * (box.Width - 3) / numLines
+                Dim y As Integer = top - 1 - CInt(values(i) * top / range)
+                Assert.Equal(Color.Black.ToArgb(), bmp.GetPixel(x, y).ToArgb())
+            Next
         End Using
-    End Function
+    End Sub
 
     <Fact>
     Public Sub LoadFillsBothArraysFromTheDesignerInputs()
@@ -31,16 +43,7 @@ Public Class Form7Tests
     Public Sub InjectionGraphPutsEachPointAtItsValueAndRedrawsOnChange()
         Using f As New Form7()
             f.Show()
-            Dim paints As Integer = 0
-            AddHandler f.PictureBox1.Paint, Sub() paints += 1
-            f.AceIncud1.Value = 100
-            Assert.True(paints > 0)
-            f.AceIncud2.Value = 50
-            f.AceIncud10.Value = 150
-            Dim values() As Single = {100, 50, 0, 0, 0, 0, 0, 0, 0, 150}
-            For i = 0 To 9
-                Assert.Equal(Color.Black.ToArgb(), PointAt(f.PictureBox1, 10, i, values(i), 200).ToArgb())
-            Next
+            AssertGraphFollows(f.PictureBox1, f.AccelInc, {100D, 50D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 150D}, 10, 200)
         End Using
     End Sub
 
@@ -48,16 +51,7 @@ Public Class Form7Tests
     Public Sub CorrectionGraphPutsEachPointAtItsValueAndRedrawsOnChange()
         Using f As New Form7()
             f.Show()
-            Dim paints As Integer = 0
-            AddHandler f.PictureBox4.Paint, Sub() paints += 1
-            f.AceRPMud1.Value = 0.5D
-            Assert.True(paints > 0)
-            f.AceRPMud4.Value = 0.25D
-            f.AceRPMud8.Value = 0.75D
-            Dim values() As Single = {0.5, 0, 0, 0.25, 0, 0, 0, 0.75}
-            For i = 0 To 7
-                Assert.Equal(Color.Black.ToArgb(), PointAt(f.PictureBox4, 7, i, values(i), 1).ToArgb())
-            Next
+            AssertGraphFollows(f.PictureBox4, f.AccelRPMadj, {0.5D, 0D, 0D, 0.25D, 0D, 0D, 0D, 0.75D}, 7, 1)
         End Using
     End Sub
 
