@@ -78,18 +78,18 @@ Public Class Form7
         ' 縦ラインを引く。
         For j = 0.0! To minDataValue Step 50
             ' Every step is a multiple of 50, so j Mod 2 is always 0 and every tick is 5 px long.
-            g.DrawLine(New Pen(Color.LightGray), 0, top - 1 - CInt(((j - 0) * top) / dataRange), right, top - 1 - CInt(((j - 0) * top) / dataRange))
+            g.DrawLine(Pens.LightGray, 0, top - 1 - CInt(((j - 0) * top) / dataRange), right, top - 1 - CInt(((j - 0) * top) / dataRange))
             If j Mod 2 = 0 Then
-                g.DrawLine(New Pen(Color.Black), 0, top - 1 - CInt(((j - 0) * top) / dataRange), 5, top - 1 - CInt(((j - 0) * top) / dataRange))
+                g.DrawLine(Pens.Black, 0, top - 1 - CInt(((j - 0) * top) / dataRange), 5, top - 1 - CInt(((j - 0) * top) / dataRange))
             Else
-                g.DrawLine(New Pen(Color.Black), 0, top - 1 - CInt(((j - 0) * top) / dataRange), 2, top - 1 - CInt(((j - 0) * top) / dataRange))
+                g.DrawLine(Pens.Black, 0, top - 1 - CInt(((j - 0) * top) / dataRange), 2, top - 1 - CInt(((j - 0) * top) / dataRange))
             End If
         Next j
         ' 横ラインを引く。
         For i = 0 To numLines
             If i > 0 Then
-                g.DrawLine(New Pen(Color.LightGray), CSng(i * right / numLines), top, CSng(i * right / numLines), 0)
-                g.DrawLine(New Pen(Color.Black), CSng(i * right / numLines), top, CSng(i * right / numLines), top - 5)
+                g.DrawLine(Pens.LightGray, CSng(i * right / numLines), top, CSng(i * right / numLines), 0)
+                g.DrawLine(Pens.Black, CSng(i * right / numLines), top, CSng(i * right / numLines), top - 5)
             End If
 
         Next i
@@ -103,10 +103,12 @@ Public Class Form7
                 x2 = ((i + 1) * right) / numLines
                 y2 = top - 1 - CInt(((Convert.ToSingle(AccelInc(i + 1).Value) - 0) * top) / dataRange)
                 ' ラインを描く
-                g.DrawLine(New Pen(Color.Blue, 3), x1, y1, x2, y2)
+                Using linePen As New Pen(Color.Blue, 3)
+                    g.DrawLine(linePen, x1, y1, x2, y2)
+                End Using
             End If
 
-            g.FillEllipse(New SolidBrush(Color.Black), x1 - 3, y1 - 3, 6, 6)
+            g.FillEllipse(Brushes.Black, x1 - 3, y1 - 3, 6, 6)
         Next i
     End Sub
 
@@ -148,25 +150,25 @@ Public Class Form7
         ' 縦ラインを引く。
         For j = minDataValue To maxDataValue Step 0.25
             If j = 1 Then
-                g.DrawLine(New Pen(Color.Black), 0, top - 1 - CInt(((j - minDataValue) * top) / dataRange), right,
+                g.DrawLine(Pens.Black, 0, top - 1 - CInt(((j - minDataValue) * top) / dataRange), right,
                    top - 1 - CInt(((j - minDataValue) * top) / dataRange))
             Else
-                g.DrawLine(New Pen(Color.LightGray), 0, top - 1 - CInt(((j - minDataValue) * top) / dataRange), right,
+                g.DrawLine(Pens.LightGray, 0, top - 1 - CInt(((j - minDataValue) * top) / dataRange), right,
                    top - 1 - CInt(((j - minDataValue) * top) / dataRange))
                 ' Since 1 is handled above, this is true only at 0, so only the zero line gets the
                 ' long tick.
                 If j Mod 1 = 0 Then
-                    g.DrawLine(New Pen(Color.Black), 0, top - 1 - CInt(((j - minDataValue) * top) / dataRange), 5, top - 1 - CInt(((j - minDataValue) * top) / dataRange))
+                    g.DrawLine(Pens.Black, 0, top - 1 - CInt(((j - minDataValue) * top) / dataRange), 5, top - 1 - CInt(((j - minDataValue) * top) / dataRange))
                 Else
-                    g.DrawLine(New Pen(Color.Black), 0, top - 1 - CInt(((j - minDataValue) * top) / dataRange), 2, top - 1 - CInt(((j - minDataValue) * top) / dataRange))
+                    g.DrawLine(Pens.Black, 0, top - 1 - CInt(((j - minDataValue) * top) / dataRange), 2, top - 1 - CInt(((j - minDataValue) * top) / dataRange))
                 End If
             End If
         Next j
         ' 横ラインを引く。
         For i = 0 To numLines
             If i > 0 Then
-                g.DrawLine(New Pen(Color.LightGray), CSng(i * right / numLines), top, CSng(i * right / numLines), 0)
-                g.DrawLine(New Pen(Color.Black), CSng(i * right / numLines), top, CSng(i * right / numLines), top - 5)
+                g.DrawLine(Pens.LightGray, CSng(i * right / numLines), top, CSng(i * right / numLines), 0)
+                g.DrawLine(Pens.Black, CSng(i * right / numLines), top, CSng(i * right / numLines), top - 5)
             End If
 
         Next i
@@ -179,10 +181,12 @@ Public Class Form7
                 x2 = ((i + 1) * right) / numLines
                 y2 = top - 1 - CInt(((Convert.ToSingle(AccelRPMadj(i + 1).Value) - minDataValue) * top) / dataRange)
                 ' ラインを描く
-                g.DrawLine(New Pen(Color.Blue, 3), x1, y1, x2, y2)
+                Using linePen As New Pen(Color.Blue, 3)
+                    g.DrawLine(linePen, x1, y1, x2, y2)
+                End Using
             End If
 
-            g.FillEllipse(New SolidBrush(Color.Black), x1 - 3, y1 - 3, 6, 6)
+            g.FillEllipse(Brushes.Black, x1 - 3, y1 - 3, 6, 6)
         Next i
     End Sub
     Private Sub AccelInc_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
