@@ -52,7 +52,7 @@ Public Class Form7
     ''' </summary>
     Private Sub PictureBox1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
         Dim g As Graphics = e.Graphics
-        Dim minDataValue As Single
+        Dim maxDataValue As Single
 
         Dim top As Integer
         Dim right As Integer
@@ -68,15 +68,15 @@ Public Class Form7
         Dim y2 As Integer
         ' ラインの終点
 
-        minDataValue = 200
+        maxDataValue = 200
         numLines = 10
 
-        Dim dataRange As Single = (minDataValue - 0)
+        Dim dataRange As Single = (maxDataValue - 0)
         top = PictureBox1.Height - 2
         right = PictureBox1.Width - 3
 
         ' 縦ラインを引く。
-        For j = 0.0! To minDataValue Step 50
+        For j = 0.0! To maxDataValue Step 50
             ' Every step is a multiple of 50, so j Mod 2 is always 0 and every tick is 5 px long.
             g.DrawLine(Pens.LightGray, 0, top - 1 - CInt(((j - 0) * top) / dataRange), right, top - 1 - CInt(((j - 0) * top) / dataRange))
             If j Mod 2 = 0 Then
