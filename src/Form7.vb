@@ -56,7 +56,7 @@ Public Class Form7
 
         Dim top As Integer
         Dim right As Integer
-        Dim j As Object
+        Dim j As Single
         Dim numLines As Integer
         Dim i As Integer
         Dim x1 As Integer
