@@ -71,18 +71,18 @@ Public Class Form7
         maxDataValue = 200
         numLines = 10
 
-        Dim dataRange As Single = (maxDataValue - 0)
+        Dim dataRange As Single = maxDataValue
         top = PictureBox1.Height - 2
         right = PictureBox1.Width - 3
 
         ' 縦ラインを引く。
         For j = 0.0! To maxDataValue Step 50
             ' Every step is a multiple of 50, so j Mod 2 is always 0 and every tick is 5 px long.
-            g.DrawLine(Pens.LightGray, 0, top - 1 - CInt(((j - 0) * top) / dataRange), right, top - 1 - CInt(((j - 0) * top) / dataRange))
+            g.DrawLine(Pens.LightGray, 0, top - 1 - CInt((j * top) / dataRange), right, top - 1 - CInt((j * top) / dataRange))
             If j Mod 2 = 0 Then
-                g.DrawLine(Pens.Black, 0, top - 1 - CInt(((j - 0) * top) / dataRange), 5, top - 1 - CInt(((j - 0) * top) / dataRange))
+                g.DrawLine(Pens.Black, 0, top - 1 - CInt((j * top) / dataRange), 5, top - 1 - CInt((j * top) / dataRange))
             Else
-                g.DrawLine(Pens.Black, 0, top - 1 - CInt(((j - 0) * top) / dataRange), 2, top - 1 - CInt(((j - 0) * top) / dataRange))
+                g.DrawLine(Pens.Black, 0, top - 1 - CInt((j * top) / dataRange), 2, top - 1 - CInt((j * top) / dataRange))
             End If
         Next j
         ' 横ラインを引く。
@@ -98,10 +98,10 @@ Public Class Form7
             ' Assigning to an Integer rounds half to even: with right = 405, 405 / 10 = 40.5
             ' becomes 40.
             x1 = i * right / numLines
-            y1 = top - 1 - CInt(((Convert.ToSingle(AccelInc(i).Value) - 0) * top) / dataRange)
+            y1 = top - 1 - CInt((Convert.ToSingle(AccelInc(i).Value) * top) / dataRange)
             If i < numLines - 1 Then
                 x2 = ((i + 1) * right) / numLines
-                y2 = top - 1 - CInt(((Convert.ToSingle(AccelInc(i + 1).Value) - 0) * top) / dataRange)
+                y2 = top - 1 - CInt((Convert.ToSingle(AccelInc(i + 1).Value) * top) / dataRange)
                 ' ラインを描く
                 Using linePen As New Pen(Color.Blue, 3)
                     g.DrawLine(linePen, x1, y1, x2, y2)
