@@ -149,7 +149,7 @@ Public Class Form7
 
         ' 縦ラインを引く。
         For j = minDataValue To maxDataValue Step 0.25
-            If j = 1 Then
+            If j = maxDataValue Then
                 g.DrawLine(Pens.Black, 0, top - 1 - CInt(((j - minDataValue) * top) / dataRange), right,
                    top - 1 - CInt(((j - minDataValue) * top) / dataRange))
             Else
