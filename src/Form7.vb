@@ -54,7 +54,7 @@ Public Class Form7
         Dim g As Graphics = e.Graphics
         Dim maxDataValue As Single
 
-        Dim top As Integer
+        Dim bottom As Integer
         Dim right As Integer
         Dim j As Single
         Dim numLines As Integer
@@ -72,24 +72,24 @@ Public Class Form7
         numLines = 10
 
         Dim dataRange As Single = maxDataValue
-        top = PictureBox1.Height - 2
+        bottom = PictureBox1.Height - 2
         right = PictureBox1.Width - 3
 
         ' 縦ラインを引く。
         For j = 0.0! To maxDataValue Step 50
             ' Every step is a multiple of 50, so j Mod 2 is always 0 and every tick is 5 px long.
-            g.DrawLine(Pens.LightGray, 0, top - 1 - CInt((j * top) / dataRange), right, top - 1 - CInt((j * top) / dataRange))
+            g.DrawLine(Pens.LightGray, 0, bottom - 1 - CInt((j * bottom) / dataRange), right, bottom - 1 - CInt((j * bottom) / dataRange))
             If j Mod 2 = 0 Then
-                g.DrawLine(Pens.Black, 0, top - 1 - CInt((j * top) / dataRange), 5, top - 1 - CInt((j * top) / dataRange))
+                g.DrawLine(Pens.Black, 0, bottom - 1 - CInt((j * bottom) / dataRange), 5, bottom - 1 - CInt((j * bottom) / dataRange))
             Else
-                g.DrawLine(Pens.Black, 0, top - 1 - CInt((j * top) / dataRange), 2, top - 1 - CInt((j * top) / dataRange))
+                g.DrawLine(Pens.Black, 0, bottom - 1 - CInt((j * bottom) / dataRange), 2, bottom - 1 - CInt((j * bottom) / dataRange))
             End If
         Next j
         ' 横ラインを引く。
         For i = 0 To numLines
             If i > 0 Then
-                g.DrawLine(Pens.LightGray, CSng(i * right / numLines), top, CSng(i * right / numLines), 0)
-                g.DrawLine(Pens.Black, CSng(i * right / numLines), top, CSng(i * right / numLines), top - 5)
+                g.DrawLine(Pens.LightGray, CSng(i * right / numLines), bottom, CSng(i * right / numLines), 0)
+                g.DrawLine(Pens.Black, CSng(i * right / numLines), bottom, CSng(i * right / numLines), bottom - 5)
             End If
 
         Next i
@@ -98,10 +98,10 @@ Public Class Form7
             ' Assigning to an Integer rounds half to even: with right = 405, 405 / 10 = 40.5
             ' becomes 40.
             x1 = i * right / numLines
-            y1 = top - 1 - CInt((Convert.ToSingle(AccelInc(i).Value) * top) / dataRange)
+            y1 = bottom - 1 - CInt((Convert.ToSingle(AccelInc(i).Value) * bottom) / dataRange)
             If i < numLines - 1 Then
                 x2 = ((i + 1) * right) / numLines
-                y2 = top - 1 - CInt((Convert.ToSingle(AccelInc(i + 1).Value) * top) / dataRange)
+                y2 = bottom - 1 - CInt((Convert.ToSingle(AccelInc(i + 1).Value) * bottom) / dataRange)
                 ' ラインを描く
                 Using linePen As New Pen(Color.Blue, 3)
                     g.DrawLine(linePen, x1, y1, x2, y2)
@@ -123,7 +123,7 @@ Public Class Form7
         Dim minDataValue As Single
         Dim maxDataValue As Single
 
-        Dim top As Integer
+        Dim bottom As Integer
         Dim right As Integer
         Dim i As Integer
         Dim j As Single
@@ -142,7 +142,7 @@ Public Class Form7
         numLines = 7
 
         Dim dataRange As Single = (maxDataValue - minDataValue)
-        top = PictureBox4.Height - 2
+        bottom = PictureBox4.Height - 2
         ' With a width of 289, right is 286, and 286 / 7 is about 40.86, so the columns sit about
         ' 41 px apart, like the inputs below.
         right = PictureBox4.Width - 3
@@ -150,36 +150,36 @@ Public Class Form7
         ' 縦ラインを引く。
         For j = minDataValue To maxDataValue Step 0.25
             If j = maxDataValue Then
-                g.DrawLine(Pens.Black, 0, top - 1 - CInt(((j - minDataValue) * top) / dataRange), right,
-                   top - 1 - CInt(((j - minDataValue) * top) / dataRange))
+                g.DrawLine(Pens.Black, 0, bottom - 1 - CInt(((j - minDataValue) * bottom) / dataRange), right,
+                   bottom - 1 - CInt(((j - minDataValue) * bottom) / dataRange))
             Else
-                g.DrawLine(Pens.LightGray, 0, top - 1 - CInt(((j - minDataValue) * top) / dataRange), right,
-                   top - 1 - CInt(((j - minDataValue) * top) / dataRange))
+                g.DrawLine(Pens.LightGray, 0, bottom - 1 - CInt(((j - minDataValue) * bottom) / dataRange), right,
+                   bottom - 1 - CInt(((j - minDataValue) * bottom) / dataRange))
                 ' Since 1 is handled above, this is true only at 0, so only the zero line gets the
                 ' long tick.
                 If j Mod 1 = 0 Then
-                    g.DrawLine(Pens.Black, 0, top - 1 - CInt(((j - minDataValue) * top) / dataRange), 5, top - 1 - CInt(((j - minDataValue) * top) / dataRange))
+                    g.DrawLine(Pens.Black, 0, bottom - 1 - CInt(((j - minDataValue) * bottom) / dataRange), 5, bottom - 1 - CInt(((j - minDataValue) * bottom) / dataRange))
                 Else
-                    g.DrawLine(Pens.Black, 0, top - 1 - CInt(((j - minDataValue) * top) / dataRange), 2, top - 1 - CInt(((j - minDataValue) * top) / dataRange))
+                    g.DrawLine(Pens.Black, 0, bottom - 1 - CInt(((j - minDataValue) * bottom) / dataRange), 2, bottom - 1 - CInt(((j - minDataValue) * bottom) / dataRange))
                 End If
             End If
         Next j
         ' 横ラインを引く。
         For i = 0 To numLines
             If i > 0 Then
-                g.DrawLine(Pens.LightGray, CSng(i * right / numLines), top, CSng(i * right / numLines), 0)
-                g.DrawLine(Pens.Black, CSng(i * right / numLines), top, CSng(i * right / numLines), top - 5)
+                g.DrawLine(Pens.LightGray, CSng(i * right / numLines), bottom, CSng(i * right / numLines), 0)
+                g.DrawLine(Pens.Black, CSng(i * right / numLines), bottom, CSng(i * right / numLines), bottom - 5)
             End If
 
         Next i
         '各点を表示
         For i = 0 To numLines
             x1 = i * right / numLines
-            ' With a height of 180, top is 178, so 0.5 maps to 177 - 89 = 88 and 0 maps to 177.
-            y1 = top - 1 - CInt(((Convert.ToSingle(AccelRPMadj(i).Value) - minDataValue) * top) / dataRange)
+            ' With a height of 180, bottom is 178, so 0.5 maps to 177 - 89 = 88 and 0 maps to 177.
+            y1 = bottom - 1 - CInt(((Convert.ToSingle(AccelRPMadj(i).Value) - minDataValue) * bottom) / dataRange)
             If i < numLines Then
                 x2 = ((i + 1) * right) / numLines
-                y2 = top - 1 - CInt(((Convert.ToSingle(AccelRPMadj(i + 1).Value) - minDataValue) * top) / dataRange)
+                y2 = bottom - 1 - CInt(((Convert.ToSingle(AccelRPMadj(i + 1).Value) - minDataValue) * bottom) / dataRange)
                 ' ラインを描く
                 Using linePen As New Pen(Color.Blue, 3)
                     g.DrawLine(linePen, x1, y1, x2, y2)

@@ -17,12 +17,12 @@ Public Class Form7Tests
         For i = 1 To inputs.Length - 1
             inputs(i).Value = values(i)
         Next
-        Dim top As Integer = box.Height - 2
+        Dim bottom As Integer = box.Height - 2
         Using bmp As New Bitmap(box.Width, box.Height)
             box.DrawToBitmap(bmp, New Rectangle(0, 0, box.Width, box.Height))
             For i = 0 To inputs.Length - 1
                 Dim x As Integer = i * (box.Width - 3) / numLines
-                Dim y As Integer = top - 1 - CInt(values(i) * top / range)
+                Dim y As Integer = bottom - 1 - CInt(values(i) * bottom / range)
                 Assert.Equal(Color.Black.ToArgb(), bmp.GetPixel(x, y).ToArgb())
             Next
         End Using
