@@ -59,14 +59,10 @@ Public Class Form7
         Dim j As Single
         Dim numLines As Integer
         Dim i As Integer
-        Dim x1 As Integer
-        ' ラインの始点
-        Dim y1 As Integer
-        ' ラインの始点
-        Dim x2 As Integer
-        ' ラインの終点
-        Dim y2 As Integer
-        ' ラインの終点
+        Dim x1 As Integer ' ラインの始点
+        Dim y1 As Integer ' ラインの始点
+        Dim x2 As Integer ' ラインの終点
+        Dim y2 As Integer ' ラインの終点
 
         maxDataValue = 200
         numLines = 10
@@ -128,14 +124,10 @@ Public Class Form7
         Dim i As Integer
         Dim j As Single
         Dim numLines As Integer
-        Dim x1 As Integer
-        ' ラインの始点
-        Dim y1 As Integer
-        ' ラインの始点
-        Dim x2 As Integer
-        ' ラインの終点
-        Dim y2 As Integer
-        ' ラインの終点
+        Dim x1 As Integer ' ラインの始点
+        Dim y1 As Integer ' ラインの始点
+        Dim x2 As Integer ' ラインの終点
+        Dim y2 As Integer ' ラインの終点
 
         maxDataValue = 1
         minDataValue = 0
