@@ -147,8 +147,8 @@ Public Class Form7
             Else
                 g.DrawLine(Pens.LightGray, 0, bottom - 1 - CInt(((j - minDataValue) * bottom) / dataRange), right,
                    bottom - 1 - CInt(((j - minDataValue) * bottom) / dataRange))
-                ' Since 1 is handled above, this is true only at 0, so only the zero line gets the
-                ' long tick.
+                ' Since maxDataValue (1) is handled above, this is true only at 0, so only the zero
+                ' line gets the long tick.
                 If j Mod 1 = 0 Then
                     g.DrawLine(Pens.Black, 0, bottom - 1 - CInt(((j - minDataValue) * bottom) / dataRange), 5, bottom - 1 - CInt(((j - minDataValue) * bottom) / dataRange))
                 Else
